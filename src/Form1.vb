@@ -259,7 +259,7 @@ Public Class Form1
 
     ' Declare structures
     <StructLayout(LayoutKind.Sequential)> _
-    Private Structure BITMAPINFOHEADER
+    Friend Structure BITMAPINFOHEADER
         ''' <summary>
         ''' Field order and sizes must match the Win32 BITMAPINFOHEADER exactly, including the two
         ''' 16-bit fields, because the structure is passed to GDI as raw memory.
@@ -278,20 +278,10 @@ Public Class Form1
     End Structure
 
     ' Declare API functions
-    Private Declare Function CreateCompatibleDC Lib "gdi32" (ByVal hdc As IntPtr) As IntPtr
     ''' <summary>
     ''' Only the header is passed, with no colour table. That is enough for 24-bit bitmaps, which
     ''' need no palette.
     ''' </summary>
-    Private Declare Function CreateDIBSection Lib "gdi32" (ByVal hdc As IntPtr, ByRef pBitmapInfo As BITMAPINFOHEADER, ByVal un As Integer, ByRef lplpVoid As IntPtr, ByVal handle As Integer, ByVal dw As Integer) As IntPtr
-    Private Declare Function BitBlt Lib "gdi32" (ByVal hDestDC As IntPtr, ByVal x As Integer, ByVal y As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hSrcDC As IntPtr, ByVal xSrc As Integer, ByVal ySrc As Integer, ByVal dwRop As Integer) As Integer
-    Private Declare Function ExtFloodFill Lib "gdi32" (ByVal hdc As IntPtr, ByVal X As Integer, ByVal Y As Integer, ByVal crColor As Integer, ByVal wFillType As Integer) As Integer
-    Private Declare Function CreateSolidBrush Lib "gdi32" (ByVal crColor As Integer) As IntPtr
-    Private Declare Function GetPixel Lib "gdi32" (ByVal hdc As IntPtr, ByVal X As Integer, ByVal Y As Integer) As Integer
-    Private Declare Function SelectObject Lib "gdi32" (ByVal hdc As IntPtr, ByVal hObject As IntPtr) As IntPtr
-    Private Declare Function DeleteObject Lib "gdi32" (ByVal hObject As IntPtr) As Integer
-    Private Declare Function DeleteDC Lib "gdi32" (ByVal hdc As IntPtr) As Integer
-    Private Declare Function GdiFlush Lib "gdi32" () As Integer
 #End Region
     Private Sub mnuFillColorRed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
