@@ -16,12 +16,12 @@ Public Class FloodFillTests
 
             Assert.NotSame(own, form.PicDisplay.Image)
             Assert.Equal(PixelFormat.Format24bppRgb, form.PicDisplay.Image.PixelFormat)
-            Assert.Equal(Blue, ArgbAt(form, 11, 11))
-            Assert.Equal(Blue, ArgbAt(form, 19, 19))
-            Assert.Equal(Black, ArgbAt(form, 10, 15))
-            Assert.Equal(Black, ArgbAt(form, 20, 20))
-            Assert.Equal(White, ArgbAt(form, 0, 0))
-            Assert.Equal(White, ArgbAt(form, 25, 15))
+            Assert.Equal(Blue, ArgbAt(form.PicDisplay, 11, 11))
+            Assert.Equal(Blue, ArgbAt(form.PicDisplay, 19, 19))
+            Assert.Equal(Black, ArgbAt(form.PicDisplay, 10, 15))
+            Assert.Equal(Black, ArgbAt(form.PicDisplay, 20, 20))
+            Assert.Equal(White, ArgbAt(form.PicDisplay, 0, 0))
+            Assert.Equal(White, ArgbAt(form.PicDisplay, 25, 15))
         End Using
     End Sub
 
@@ -32,11 +32,11 @@ Public Class FloodFillTests
             MouseDownAt(form.PicDisplay, 10, 10)
 
             Dim red As Integer = Color.Red.ToArgb()
-            Assert.Equal(red, ArgbAt(form, 20, 20))
-            Assert.Equal(red, ArgbAt(form, 15, 10))
-            Assert.Equal(red, ArgbAt(form, 20, 15))
-            Assert.Equal(White, ArgbAt(form, 15, 15))
-            Assert.Equal(White, ArgbAt(form, 5, 5))
+            Assert.Equal(red, ArgbAt(form.PicDisplay, 20, 20))
+            Assert.Equal(red, ArgbAt(form.PicDisplay, 15, 10))
+            Assert.Equal(red, ArgbAt(form.PicDisplay, 20, 15))
+            Assert.Equal(White, ArgbAt(form.PicDisplay, 15, 15))
+            Assert.Equal(White, ArgbAt(form.PicDisplay, 5, 5))
         End Using
     End Sub
 
@@ -50,8 +50,8 @@ Public Class FloodFillTests
             ClickOn(form.PictureBox19)
             MouseDownAt(form.PicDisplay, 12, 12)
 
-            Assert.Equal(shade.ToArgb(), ArgbAt(form, 15, 15))
-            Assert.Equal(Blue, ArgbAt(form, 16, 15))
+            Assert.Equal(shade.ToArgb(), ArgbAt(form.PicDisplay, 15, 15))
+            Assert.Equal(Blue, ArgbAt(form.PicDisplay, 16, 15))
         End Using
     End Sub
 

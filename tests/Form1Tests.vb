@@ -6,8 +6,8 @@ Public Class Form1Tests
             Assert.Equal("Ari Coloring Book", form.Text)
             Assert.Equal(New Size(638, 478), form.PicDisplay.Image.Size)
             Assert.NotSame(Cursors.Default, form.PicDisplay.Cursor)
-            Assert.Equal(Color.Red.ToArgb(), CType(form.PictureBox28.Image, Bitmap).GetPixel(20, 20).ToArgb())
-            Assert.Equal(Color.Crimson.ToArgb(), CType(form.PictureBox26.Image, Bitmap).GetPixel(20, 20).ToArgb())
+            Assert.Equal(Color.Red.ToArgb(), ArgbAt(form.PictureBox28, 20, 20))
+            Assert.Equal(Color.Crimson.ToArgb(), ArgbAt(form.PictureBox26, 20, 20))
         End Using
     End Sub
 
@@ -15,7 +15,7 @@ Public Class Form1Tests
     Sub SwatchClickChangesThePreview()
         Using form As New Form1()
             ClickOn(form.PictureBox19)
-            Assert.Equal(Color.Blue.ToArgb(), CType(form.PictureBox28.Image, Bitmap).GetPixel(20, 20).ToArgb())
+            Assert.Equal(Color.Blue.ToArgb(), ArgbAt(form.PictureBox28, 20, 20))
         End Using
     End Sub
 

@@ -31,8 +31,8 @@ Module Helpers
         Return picture
     End Function
 
-    Function ArgbAt(ByVal form As Form1, ByVal x As Integer, ByVal y As Integer) As Integer
-        Return CType(form.PicDisplay.Image, Bitmap).GetPixel(x, y).ToArgb()
+    Function ArgbAt(ByVal box As PictureBox, ByVal x As Integer, ByVal y As Integer) As Integer
+        Return CType(box.Image, Bitmap).GetPixel(x, y).ToArgb()
     End Function
 
     Function Pixels(ByVal image As Image) As Integer()
