@@ -219,9 +219,9 @@ Public Class Form1
 
         'Clear up allagments
         DeleteObject(lonhNewbmpDC_Fill)
-        DeleteObject(SelectObject(lonhNewbmpDC, lonhNewbmpDC_Fill))
-        DeleteObject(SelectObject(lonhNewbmpDC, lonhNewbmp))
-        DeleteObject(SelectObject(lonhBDC, lonhBDCbmp))
+        DeleteObject(SelectObject(lonhNewbmpDC, lonObjectNewDC))
+        DeleteObject(SelectObject(lonhNewbmpDC, lonhObhectOldDCbmp))
+        DeleteObject(SelectObject(lonhBDC, lonhNewbmpColor))
         DeleteObject(lonObjectNewDC)
         DeleteObject(lonDIBSectionData)
         DeleteObject(lonhObhectOldDCbmp)

@@ -14,10 +14,14 @@ Friend Module Gdi32
     Private Const PixelFormat24bppRGB As Integer = &H21808
     Private Const CLR_INVALID As Integer = &HFFFFFFFF
 
+    ' What a new DC holds until something else is selected: a white brush and a 1×1 bitmap.
+    ' Deleting them does nothing.
+    Private ReadOnly stockBitmap As IntPtr = New Bitmap(1, 1).GetHbitmap()
     Private ReadOnly contexts As New Dictionary(Of IntPtr, DeviceContext)
-    Private ReadOnly brushes As New Dictionary(Of IntPtr, Integer)
-    Private ReadOnly bitmaps As New HashSet(Of IntPtr)
+    Friend ReadOnly brushes As New Dictionary(Of IntPtr, Integer)
+    Friend ReadOnly bitmaps As New HashSet(Of IntPtr) From {stockBitmap}
     Private lastHandle As Integer
+    Private ReadOnly stockBrush As IntPtr = CreateSolidBrush(&HFFFFFF)
 
     Private Declare Function GdipCreateBitmapFromScan0 Lib "gdiplus" (ByVal width As Integer, ByVal height As Integer, ByVal stride As Integer, ByVal format As Integer, ByVal scan0 As IntPtr, ByRef bitmap As IntPtr) As Integer
     Private Declare Function GdipBitmapGetPixel Lib "gdiplus" (ByVal bitmap As IntPtr, ByVal x As Integer, ByVal y As Integer, ByRef argb As Integer) As Integer
@@ -31,7 +35,7 @@ Friend Module Gdi32
 
     Public Function CreateCompatibleDC(ByVal hdc As IntPtr) As IntPtr
         CreateCompatibleDC = NewHandle()
-        contexts.Add(CreateCompatibleDC, New DeviceContext())
+        contexts.Add(CreateCompatibleDC, New DeviceContext With {.Bitmap = stockBitmap, .Brush = stockBrush})
     End Function
 
     ''' <summary>
@@ -128,9 +132,14 @@ Friend Module Gdi32
     End Function
 
     ''' <summary>
-    ''' Frees a brush or a bitmap; a handle that is not (or no longer) valid answers zero.
+    ''' Frees a brush or a bitmap; one that is selected into a DC, or a handle that is not (or no
+    ''' longer) valid, answers zero.
     ''' </summary>
     Public Function DeleteObject(ByVal hObject As IntPtr) As Integer
+        If hObject = stockBrush OrElse hObject = stockBitmap Then Return 1
+        For Each dc As DeviceContext In contexts.Values
+            If dc.Bitmap = hObject OrElse dc.Brush = hObject Then Return 0
+        Next
         If brushes.Remove(hObject) Then Return 1
         If bitmaps.Remove(hObject) Then
             GdipDisposeImage(hObject)

@@ -26,6 +26,17 @@ Public Class FloodFillTests
     End Sub
 
     <Fact>
+    Sub AFillReleasesTheBitmapsAndTheBrushItMade()
+        Using form As New Form1()
+            form.PicDisplay.Image = Outlined()
+            Dim held As Integer = Gdi32.bitmaps.Count + Gdi32.brushes.Count
+            MouseDownAt(form.PicDisplay, 15, 15)
+
+            Assert.Equal(held, Gdi32.bitmaps.Count + Gdi32.brushes.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Sub ClickOnTheOutlineRecoloursTheWholeLineOnly()
         Using form As New Form1()
             form.PicDisplay.Image = Outlined()
