@@ -278,10 +278,6 @@ Public Class Form1
     End Structure
 
     ' Declare API functions
-    ''' <summary>
-    ''' Only the header is passed, with no colour table. That is enough for 24-bit bitmaps, which
-    ''' need no palette.
-    ''' </summary>
 #End Region
     Private Sub mnuFillColorRed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 

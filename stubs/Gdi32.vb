@@ -14,8 +14,8 @@ Friend Module Gdi32
     Private Const PixelFormat24bppRGB As Integer = &H21808
     Private Const CLR_INVALID As Integer = &HFFFFFFFF
 
-    ' What a new DC holds until something else is selected: a white brush and a 1×1 bitmap.
-    ' Deleting them does nothing.
+    ' What a new DC holds until something else is selected: a 1×1 bitmap here and a white brush
+    ' (stockBrush, made once brushes exists). Deleting them does nothing.
     Private ReadOnly stockBitmap As IntPtr = New Bitmap(1, 1).GetHbitmap()
     Private ReadOnly contexts As New Dictionary(Of IntPtr, DeviceContext)
     Friend ReadOnly brushes As New Dictionary(Of IntPtr, Integer)
@@ -39,6 +39,8 @@ Friend Module Gdi32
     End Function
 
     ''' <summary>
+    ''' Only the header is passed, with no colour table. That is enough for 24-bit bitmaps, which
+    ''' need no palette.
     ''' Makes a 24-bit libgdiplus bitmap of the header's width and height. libgdiplus keeps its
     ''' pixels, so no pointer to them is handed out: lplpVoid is set to zero.
     ''' </summary>
