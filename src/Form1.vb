@@ -163,9 +163,9 @@ Public Class Form1
     ''' </summary>
     Public Sub FloodFill(ByRef mbmp As Bitmap, ByVal col As System.Drawing.Color, _
         ByVal Pt As Point)
-        Dim lonhBDC, lonhNewbmpDC, lonDIBSectionData, lonObjectNewDC, _
-             lonhNewbmp, lonhObhectOldDCbmp, lonhBDCbmp, _
-             lonhNewbmpColor, lonhNewbmpDC_Fill As IntPtr
+        Dim lonhBDC, lonhNewbmpDC, lonDIBSectionData, lonhNewbmpDCOldBrush, _
+             lonhNewbmp, lonhNewbmpDCOldbmp, lonhBDCbmp, _
+             lonhBDCOldbmp, lonhNewbmpDCBrush As IntPtr
 
         If mbmp Is Nothing Then Exit Sub
 
@@ -190,11 +190,11 @@ Public Class Form1
         lonhBDCbmp = mbmp.GetHbitmap
         ' SelectObject returns the DC's previous bitmap, which has to be reselected or released
         ' before the DC goes away.
-        lonhNewbmpColor = SelectObject(lonhBDC, lonhBDCbmp)
+        lonhBDCOldbmp = SelectObject(lonhBDC, lonhBDCbmp)
 
         ' 0 asks for RGB colour entries. lonDIBSectionData receives the address of the pixel bits.
         lonhNewbmp = CreateDIBSection(lonhNewbmpDC, BI, 0, lonDIBSectionData, 0, 0)
-        lonhObhectOldDCbmp = SelectObject(lonhNewbmpDC, lonhNewbmp)
+        lonhNewbmpDCOldbmp = SelectObject(lonhNewbmpDC, lonhNewbmp)
         ' The copy is the same size as the source and starts at 0,0, so source and DIB pixels line
         ' up one to one.
         BitBlt(lonhNewbmpDC, 0, 0, mbmp.Width, mbmp.Height, lonhBDC, 0, 0, SRCCOPY)
@@ -203,10 +203,10 @@ Public Class Form1
 
         ' ToOle gives a COLORREF laid out as &H00BBGGRR, without alpha. For example, Color.Red
         ' becomes &H0000FF, which is 255.
-        lonhNewbmpDC_Fill = CreateSolidBrush(System.Drawing.ColorTranslator.ToOle(col))
+        lonhNewbmpDCBrush = CreateSolidBrush(System.Drawing.ColorTranslator.ToOle(col))
         ' ExtFloodFill paints with whatever brush is selected in the DC, so the new brush must be
         ' selected first.
-        lonObjectNewDC = SelectObject(lonhNewbmpDC, lonhNewbmpDC_Fill)
+        lonhNewbmpDCOldBrush = SelectObject(lonhNewbmpDC, lonhNewbmpDCBrush)
         ' Fill type 1 fills every pixel connected to Pt that has exactly the colour GetPixel read
         ' there. Clicking an outline therefore recolours the whole connected line. Slightly
         ' different edge pixels stay unfilled. Clicking an area already in the fill colour changes
@@ -218,26 +218,26 @@ Public Class Form1
         mbmp = Image.FromHbitmap(lonhNewbmp)
 
         'Clear up allagments
-        DeleteObject(lonhNewbmpDC_Fill)
-        DeleteObject(SelectObject(lonhNewbmpDC, lonObjectNewDC))
-        DeleteObject(SelectObject(lonhNewbmpDC, lonhObhectOldDCbmp))
-        DeleteObject(SelectObject(lonhBDC, lonhNewbmpColor))
-        DeleteObject(lonObjectNewDC)
+        DeleteObject(lonhNewbmpDCBrush)
+        DeleteObject(SelectObject(lonhNewbmpDC, lonhNewbmpDCOldBrush))
+        DeleteObject(SelectObject(lonhNewbmpDC, lonhNewbmpDCOldbmp))
+        DeleteObject(SelectObject(lonhBDC, lonhBDCOldbmp))
+        DeleteObject(lonhNewbmpDCOldBrush)
         DeleteObject(lonDIBSectionData)
-        DeleteObject(lonhObhectOldDCbmp)
-        DeleteObject(lonhNewbmpColor)
+        DeleteObject(lonhNewbmpDCOldbmp)
+        DeleteObject(lonhBDCOldbmp)
         DeleteObject(lonhNewbmp)
         DeleteDC(lonhNewbmpDC)
         DeleteDC(lonhBDC)
 
-        lonhBDCbmp = CType(0, IntPtr)
-        lonObjectNewDC = CType(0, IntPtr)
-        lonDIBSectionData = CType(0, IntPtr)
-        lonhObhectOldDCbmp = CType(0, IntPtr)
-        lonhNewbmpColor = CType(0, IntPtr)
-        lonhNewbmp = CType(0, IntPtr)
-        lonhNewbmpDC = CType(0, IntPtr)
-        lonhBDC = CType(0, IntPtr)
+        lonhBDCbmp = IntPtr.Zero
+        lonhNewbmpDCOldBrush = IntPtr.Zero
+        lonDIBSectionData = IntPtr.Zero
+        lonhNewbmpDCOldbmp = IntPtr.Zero
+        lonhBDCOldbmp = IntPtr.Zero
+        lonhNewbmp = IntPtr.Zero
+        lonhNewbmpDC = IntPtr.Zero
+        lonhBDC = IntPtr.Zero
         BI = Nothing
     End Sub
 
@@ -276,8 +276,6 @@ Public Class Form1
         Public biClrUsed As Integer
         Public biClrImportant As Integer
     End Structure
-
-    ' Declare API functions
 #End Region
     Private Sub mnuFillColorRed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
